@@ -1,0 +1,9 @@
+''' <summary>
+''' "About authoring" window, opened from fMain's LinkLabel1.
+''' </summary>
+Public Class fAbout
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+End Class

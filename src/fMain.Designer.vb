@@ -266,7 +266,7 @@ Partial Class fMain
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(105, 20)
         Me.Label4.TabIndex = 7
-        Me.Label4.Text = "Freno trasero"
+        Me.Label4.Text = "Freno delantero"
         '
         'TabControl1
         '
@@ -645,7 +645,7 @@ Partial Class fMain
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(122, 20)
         Me.Label5.TabIndex = 8
-        Me.Label5.Text = "Freno delantero"
+        Me.Label5.Text = "Freno trasero"
         '
         'TabPage2
         '

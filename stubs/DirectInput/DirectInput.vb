@@ -34,11 +34,11 @@ Namespace Microsoft.DirectX.DirectInput
     End Structure
 
     Public Class DeviceList
-        Private ReadOnly items As New List(Of DeviceInstance)
+        Private ReadOnly items As List(Of DeviceInstance)
         Private position As Integer = -1
 
-        Friend Sub New(found As IEnumerable(Of DeviceInstance))
-            items.AddRange(found)
+        Friend Sub New(found As List(Of DeviceInstance))
+            items = found
         End Sub
 
         Public ReadOnly Property Count As Integer

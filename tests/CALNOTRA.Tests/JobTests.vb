@@ -71,13 +71,15 @@ Public Class JobTests
         Using bench As New Bench()
             bench.Form.TabControl1.SelectedTab = bench.Form.TabPage3
             Dim f As Global.CALNOTRA.fMain = bench.Form
-            For Each command As KeyValuePair(Of Button, String) In {New KeyValuePair(Of Button, String)(f.Button1, "1"),
-                                                                   New KeyValuePair(Of Button, String)(f.Button3, "3"),
-                                                                   New KeyValuePair(Of Button, String)(f.Button2, "0")}
-                command.Key.PerformClick()
-                Bench.Tick(f.Timer2)
-                Assert.Equal("MP Status: " & command.Value, f.status.Text)
-            Next
+            f.Button1.PerformClick()
+            Bench.Tick(f.Timer2)
+            Assert.Equal("MP Status: 1", f.status.Text)
+            f.Button3.PerformClick()
+            Bench.Tick(f.Timer2)
+            Assert.Equal("MP Status: 3", f.status.Text)
+            f.Button2.PerformClick()
+            Bench.Tick(f.Timer2)
+            Assert.Equal("MP Status: 0", f.status.Text)
         End Using
     End Sub
 

@@ -27,7 +27,7 @@ static struct {
     int output_count;
     kept_call calls[CHANNELS];  /* the last arguments of each call, by function (and channel) */
     int call_count;
-    float mp[13];               /* 0 state, 7/8 axis positions, 9/10 torques, 11/12 speeds */
+    float mp[13];               /* 0 state; lateral/frontal axis: 7/8 positions, 9/10 torques, 11/12 speeds */
 } device;
 
 static channel *find(channel *table, int count, const char *name)
@@ -171,18 +171,18 @@ int MP_updateMotionParameters(int optimization, int motion_type, float speed, fl
     return 1;
 }
 
-/* While engaged, the axes move to frontal and lateral; their speeds are how far each moved, their
- * torques xacc and yacc. */
+/* While engaged, the frontal axis (8) moves to frontal and the lateral one (7) to lateral; their
+ * speeds (12, 11) are how far each moved, their torques (10, 9) xacc and yacc. */
 int MP_updateDynamicParameters(float frontal, float lateral, float xacc, float yacc, float zacc)
 {
     record(__func__, "%g %g %g %g %g", frontal, lateral, xacc, yacc, zacc);
     if (device.mp[0] == 1) {
-        device.mp[11] = fabsf(frontal - device.mp[7]);
-        device.mp[12] = fabsf(lateral - device.mp[8]);
-        device.mp[7] = frontal;
-        device.mp[8] = lateral;
-        device.mp[9] = xacc;
-        device.mp[10] = yacc;
+        device.mp[12] = fabsf(frontal - device.mp[8]);
+        device.mp[11] = fabsf(lateral - device.mp[7]);
+        device.mp[8] = frontal;
+        device.mp[7] = lateral;
+        device.mp[10] = xacc;
+        device.mp[9] = yacc;
     }
     return 1;
 }

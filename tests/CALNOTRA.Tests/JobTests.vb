@@ -166,7 +166,7 @@ Public Class JobTests
             f.TabControl1.SelectedTab = f.TabPage4
             Bench.Tick(f.Timer2)
             Bench.Tick(f.Timer1)
-            Assert.Equal({454, 114, 227, 113}, {f.eje1p.Width, f.eje2p.Width, f.eje1v.Width, f.eje2v.Width})
+            Assert.Equal({114, 454, 113, 227}, {f.eje1p.Width, f.eje2p.Width, f.eje1v.Width, f.eje2v.Width})
             Assert.Equal({363, 182, 318}, {f.pesor.Width, f.pesol.Width, f.pesom.Width})
             Assert.Equal("0,4", f.tbpeso.Text)
             Assert.Equal(91, f.PictureBox2.Width)
@@ -175,7 +175,7 @@ Public Class JobTests
             f.CheckBox4.Checked = True
             f.TrackBar3.Value = 4095
             Bench.Tick(f.Timer1)
-            Assert.Equal({454, 227}, {f.eje1par.Width, f.eje2par.Width})
+            Assert.Equal({227, 454}, {f.eje1par.Width, f.eje2par.Width})
         End Using
     End Sub
 

@@ -325,7 +325,7 @@ Public Class fMain
 
         g1 = getValue_JALTALORBabel("SWING")
 
-        PictureBox2.Width = g1 * 454
+        PictureBox2.Width = limit(g1, 1, 0) * 454
 
         TextBox4.Text = "" & g1
 

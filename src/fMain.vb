@@ -559,7 +559,7 @@ Public Class fMain
 
     End Sub
 
-    Private Sub CheckBox4_CheckedChanged(sender As Object, e As EventArgs) Handles ingn.CheckedChanged
+    Private Sub ingn_CheckedChanged(sender As Object, e As EventArgs) Handles ingn.CheckedChanged
 
     End Sub
 
@@ -683,7 +683,7 @@ Public Class fMain
 
     End Sub
 
-    Private Sub CheckBox4_CheckedChanged_1(sender As Object, e As EventArgs) Handles CheckBox4.CheckedChanged
+    Private Sub CheckBox4_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox4.CheckedChanged
 
         ' TrackBar3 starts disabled in the designer and is usable only while manual acceleration
         ' is on.

@@ -319,7 +319,7 @@ Public Class fMain
         g1 = limit(g1, 1, 0)
         pesom.Width = g1 * 454
 
-        tbpeso.Text = "" & getValue_JALTALORBabel("RWEIGHT") - getValue_JALTALORBabel("LWEIGHT")
+        tbpeso.Text = getValue_JALTALORBabel("RWEIGHT") - getValue_JALTALORBabel("LWEIGHT")
 
         ' latitudinal angle
 
@@ -327,7 +327,7 @@ Public Class fMain
 
         PictureBox2.Width = limit(g1, 1, 0) * 454
 
-        TextBox4.Text = "" & g1
+        TextBox4.Text = g1
 
     End Sub
 
@@ -472,9 +472,9 @@ Public Class fMain
 
                 ' DirectInput axes default to 0..65535, so dividing gives 0..1. Example: X = 32767
                 ' gives 0.5. Y goes to frontal, X to lateral, Z to zacc.
-                jx.Text = "JOY X: " & CStr(Math.Round(js.X / 65535, 3))
-                jy.Text = "JOY Y: " & CStr(Math.Round(js.Y / 65535, 3))
-                jz.Text = "JOY Z: " & CStr(Math.Round(js.Z / 65535, 3))
+                jx.Text = "JOY X: " & Math.Round(js.X / 65535, 3)
+                jy.Text = "JOY Y: " & Math.Round(js.Y / 65535, 3)
+                jz.Text = "JOY Z: " & Math.Round(js.Z / 65535, 3)
 
                 ' actualizar parametros mp dinamicos:
                 MP_updateDynamicParameters(js.Y / 65535, js.X / 65535, 0.5, 0.5, js.Z / 65535)
@@ -533,13 +533,13 @@ Public Class fMain
 
 
         ' The code typed in tbcod is converted to the Integer parameter id.
-        tbrescod.Text = "" & MP_getParameter(tbcod.Text)
+        tbrescod.Text = MP_getParameter(tbcod.Text)
 
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         ' Reads any channel by the name typed in TextBox1.
-        TextBox2.Text = "" & getValue_JALTALORBabel(TextBox1.Text)
+        TextBox2.Text = getValue_JALTALORBabel(TextBox1.Text)
 
     End Sub
 

@@ -153,8 +153,8 @@ Public Class fMain
         ee.Width = 0
         pbwheel.Width = 0
 
-        ' g1..g6 are reused. They first hold calibration voltages, then live values, then serve as
-        ' scratch for the platform readings.
+        ' g1..g6 are reused. They first hold calibration voltages, then live values; g1 last holds
+        ' SWING.
         Dim g1 As Single
         Dim g2 As Single
         Dim g3 As Single
@@ -274,50 +274,32 @@ Public Class fMain
 
         'ANGULOS DE LOS EJES
 
-        g1 = MP_getParameter(7)
         ' Ids 7/8 are the axis angles, 11/12 the speeds and 9/10 the torques. Each is clamped to
         ' 0..1 before scaling to the bar.
-        g1 = limit(g1, 1, 0)
-        eje1p.Width = g1 * 454
+        eje1p.Width = limit(MP_getParameter(7), 1, 0) * 454
 
-        g1 = MP_getParameter(8)
-        g1 = limit(g1, 1, 0)
-        eje2p.Width = g1 * 454
+        eje2p.Width = limit(MP_getParameter(8), 1, 0) * 454
 
         ' VELOCIDADES DE LOS EJES
-        g1 = MP_getParameter(11)
-        g1 = limit(g1, 1, 0)
-        eje1v.Width = g1 * 454
+        eje1v.Width = limit(MP_getParameter(11), 1, 0) * 454
 
-        g1 = MP_getParameter(12)
-        g1 = limit(g1, 1, 0)
-        eje2v.Width = g1 * 454
+        eje2v.Width = limit(MP_getParameter(12), 1, 0) * 454
         ' PARES DE LOS EJES
-        g1 = MP_getParameter(9)
-        g1 = limit(g1, 1, 0)
-        eje1par.Width = g1 * 454
+        eje1par.Width = limit(MP_getParameter(9), 1, 0) * 454
 
-        g1 = MP_getParameter(10)
-        g1 = limit(g1, 1, 0)
-        eje2par.Width = g1 * 454
+        eje2par.Width = limit(MP_getParameter(10), 1, 0) * 454
 
 
         ' PESOS DE LAS RUEDAS
 
-        g1 = getValue_JALTALORBabel("RWEIGHT")
-        g1 = limit(g1, 1, 0)
-        pesor.Width = g1 * 454
+        pesor.Width = limit(getValue_JALTALORBabel("RWEIGHT"), 1, 0) * 454
 
-        g1 = getValue_JALTALORBabel("LWEIGHT")
-        g1 = limit(g1, 1, 0)
-        pesol.Width = g1 * 454
+        pesol.Width = limit(getValue_JALTALORBabel("LWEIGHT"), 1, 0) * 454
 
         ' Maps the right-minus-left difference from -1..1 onto 0..1, with 0.5 as the midpoint.
         ' Example: R = 0.8, L = 0.4 gives 0.7, which is 318 px. tbpeso shows the raw difference,
         ' unclamped.
-        g1 = 0.5 + ((getValue_JALTALORBabel("RWEIGHT") - getValue_JALTALORBabel("LWEIGHT")) / 2)
-        g1 = limit(g1, 1, 0)
-        pesom.Width = g1 * 454
+        pesom.Width = limit(0.5 + ((getValue_JALTALORBabel("RWEIGHT") - getValue_JALTALORBabel("LWEIGHT")) / 2), 1, 0) * 454
 
         tbpeso.Text = getValue_JALTALORBabel("RWEIGHT") - getValue_JALTALORBabel("LWEIGHT")
 
@@ -389,10 +371,7 @@ Public Class fMain
     ''' TrackBar1 spans 0..1000, so "GEARF" receives 0..1. Example: 250 gives 0.25.
     ''' </summary>
     Private Sub TrackBar1_Scroll(sender As Object, e As EventArgs) Handles TrackBar1.Scroll
-        Dim vr As Single
-        vr = TrackBar1.Value
-        vr /= 1000
-        setValue_JALTALORBabel("GEARF", vr)
+        setValue_JALTALORBabel("GEARF", TrackBar1.Value / 1000)
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
